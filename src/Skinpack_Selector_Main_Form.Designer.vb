@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Skinpack_Selector_Main_Form
     Inherits System.Windows.Forms.Form
 
@@ -1976,5 +1977,51 @@ Partial Class Skinpack_Selector_Main_Form
         Me.ResumeLayout(False)
 
     End Sub
+
+    Friend WithEvents GBMenu As System.Windows.Forms.GroupBox
+    Friend WithEvents GBInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdModHub As System.Windows.Forms.Button
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents pbClan As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdClan As System.Windows.Forms.Button
+    Friend WithEvents lblFAQ As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents lblHowTo1 As System.Windows.Forms.Label
+    Friend WithEvents lblHowTo As System.Windows.Forms.Label
+    Friend WithEvents cmdClean As System.Windows.Forms.Button
+    Friend WithEvents cmdInstallAll As System.Windows.Forms.Button
+    Friend WithEvents cmdPath As System.Windows.Forms.Button
+    Friend WithEvents cmdInstallSelected As System.Windows.Forms.Button
+    Friend WithEvents lblPath As System.Windows.Forms.Label
+    Friend WithEvents gpbSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents TPPoland As System.Windows.Forms.TabControl
+    Friend WithEvents TPGermany As System.Windows.Forms.TabPage
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblTierX As System.Windows.Forms.Label
+    Friend WithEvents TPUSA As System.Windows.Forms.TabPage
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents TPChina As System.Windows.Forms.TabPage
+    Friend WithEvents GBPreview As System.Windows.Forms.GroupBox
+    Friend WithEvents GBPreviewLeftRight As System.Windows.Forms.GroupBox
+    Friend WithEvents GBPreviewFrontBack As System.Windows.Forms.GroupBox
 
 End Class
