@@ -34,7 +34,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' Runs the folder prompt before any install. Everything later builds on the text in txtPath,
     ''' not on fbdPath.
     ''' </summary>
-    Private Sub Skinpack_Selector_Main_Form_Load(sender As Object, e As EventArgs)
+    Private Sub Skinpack_Selector_Main_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             MsgBox("Please select the path of your WoT installation.")
             ' The dialog result is not checked, so a cancelled dialog leaves SelectedPath as it
@@ -54,11 +54,11 @@ Partial Public Class Skinpack_Selector_Main_Form
         PBInstallation.Value = 100
     End Sub
 
-    Private Sub cmdModHub_Click(sender As Object, e As EventArgs)
+    Private Sub cmdModHub_Click(sender As Object, e As EventArgs) Handles cmdModHub.Click
         System.Diagnostics.Process.Start("https://mods.example/skinpack/")
     End Sub
 
-    Private Sub pbClan_Click(sender As Object, e As EventArgs)
+    Private Sub pbClan_Click(sender As Object, e As EventArgs) Handles pbClan.Click, cmdClan.Click
         System.Diagnostics.Process.Start("https://clan.example/")
     End Sub
 
@@ -67,7 +67,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' order on the UI thread. An exception in one install method is not caught here, so the later
     ''' nations are skipped and the bar stays at the last value set.
     ''' </summary>
-    Private Sub cmdInstallAll_Click(sender As Object, e As EventArgs)
+    Private Sub cmdInstallAll_Click(sender As Object, e As EventArgs) Handles cmdInstallAll.Click
         ' Passed ByRef to parameters typed Object. A Const can only go in as a copy, so the
         ' callees cannot change it.
         Const bAllTanks As Boolean = True
@@ -113,7 +113,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' Unlike the load prompt, stores the folder exactly as picked, without the res_mods suffix or
     ''' a trailing backslash. Installs and Clean then work directly under that folder.
     ''' </summary>
-    Private Sub cmdPath_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPath_Click(sender As Object, e As EventArgs) Handles cmdPath.Click
 
         fbdPath.ShowDialog()
 
@@ -125,7 +125,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' Same sequence as cmdInstallAll_Click, but a tank goes in only if its check box is ticked.
     ''' Both handlers need the same change when a nation is added.
     ''' </summary>
-    Private Sub cmdInstallSelected_Click(sender As Object, e As EventArgs)
+    Private Sub cmdInstallSelected_Click(sender As Object, e As EventArgs) Handles cmdInstallSelected.Click
         'Variablen deklarieren
         Const bAllTanks As Boolean = False
         PBInstallation.Value = 0
@@ -166,7 +166,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' Empties the mod folder by deleting txtPath with all its contents and recreating it empty.
     ''' Whatever folder txtPath names is wiped, including one picked through cmdPath_Click.
     ''' </summary>
-    Private Sub cmdClean_Click(sender As Object, e As EventArgs)
+    Private Sub cmdClean_Click(sender As Object, e As EventArgs) Handles cmdClean.Click
         Try
 
 
@@ -181,7 +181,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     End Sub
 
     '############################################################################################################Deutsche Skins------------------------------------------------------------------------------------------
-    Private Sub cbLeopard1_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbLeopard1_MouseHover(sender As Object, e As EventArgs) Handles cbLeopard1.MouseHover
         ' Every hover handler sets all four picture boxes, so the preview always shows a single
         ' vehicle. The last hovered one stays until another hover.
         PBFront.Image = My.Resources.G89_Leopard1_Front
@@ -189,37 +189,37 @@ Partial Public Class Skinpack_Selector_Main_Form
         PBLinks.Image = My.Resources.G89_Leopard1_Links
         PBRechts.Image = My.Resources.G89_Leopard1_Rechts
     End Sub
-    Private Sub cbVK3002M_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbVK3002M_MouseHover(sender As Object, e As EventArgs) Handles cbVK3002M.MouseHover
         PBFront.Image = My.Resources.G96_VK3002M_Front
         PBHeck.Image = My.Resources.G96_VK3002M_Heck
         PBLinks.Image = My.Resources.G96_VK3002M_Links
         PBRechts.Image = My.Resources.G96_VK3002M_Rechts
     End Sub
-    Private Sub cbVK1602_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbVK1602_MouseHover(sender As Object, e As EventArgs) Handles cbVK1602.MouseHover
         PBFront.Image = My.Resources.G26_VK1602_Front
         PBHeck.Image = My.Resources.G26_VK1602_Heck
         PBLinks.Image = My.Resources.G26_VK1602_Links
         PBRechts.Image = My.Resources.G26_VK1602_Rechts
     End Sub
-    Private Sub cbVK2801_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbVK2801_MouseHover(sender As Object, e As EventArgs) Handles cbVK2801.MouseHover
         PBFront.Image = My.Resources.G66_VK2801_Front
         PBHeck.Image = My.Resources.G66_VK2801_Heck
         PBLinks.Image = My.Resources.G66_VK2801_Links
         PBRechts.Image = My.Resources.G66_VK2801_Rechts
     End Sub
-    Private Sub cb88Tiger_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cb88Tiger_MouseHover(sender As Object, e As EventArgs) Handles cb88Tiger.MouseHover
         PBFront.Image = My.Resources.G65_JagdTiger_SdKfz_185_Front
         PBHeck.Image = My.Resources.G65_JagdTiger_SdKfz_185_Heck
         PBLinks.Image = My.Resources.G65_JagdTiger_SdKfz_185_Links
         PBRechts.Image = My.Resources.G65_JagdTiger_SdKfz_185_Rechts
     End Sub
-    Private Sub cbSkorpionG_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbSkorpionG_MouseHover(sender As Object, e As EventArgs) Handles cbSkorpionG.MouseHover
         PBFront.Image = My.Resources.G114_Rheinmetall_Skorpian_Front
         PBHeck.Image = My.Resources.G114_Rheinmetall_Skorpian_Heck
         PBLinks.Image = My.Resources.G114_Rheinmetall_Skorpian_Links
         PBRechts.Image = My.Resources.G114_Rheinmetall_Skorpian_Rechts
     End Sub
-    Private Sub cbTiger131_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbTiger131_MouseHover(sender As Object, e As EventArgs) Handles cbTiger131.MouseHover
         PBFront.Image = My.Resources.G137_PzVI_Tiger_217_Front
         PBHeck.Image = My.Resources.G137_PzVI_Tiger_217_Heck
         PBLinks.Image = My.Resources.G137_PzVI_Tiger_217_Links
@@ -255,25 +255,25 @@ Partial Public Class Skinpack_Selector_Main_Form
     End Sub
 
     '############################################################################################################American Skins------------------------------------------------------------------------------------------
-    Private Sub cbM56_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbM56_MouseHover(sender As Object, e As EventArgs) Handles cbM56.MouseHover
         PBFront.Image = My.Resources.A101_m56_Front
         PBHeck.Image = My.Resources.A101_m56_Heck
         PBLinks.Image = My.Resources.A101_m56_Links
         PBRechts.Image = My.Resources.A101_m56_Rechts
     End Sub
-    Private Sub cbT32_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbT32_MouseHover(sender As Object, e As EventArgs) Handles cbT32.MouseHover
         PBFront.Image = My.Resources.A12_T32_Front
         PBHeck.Image = My.Resources.A12_T32_Heck
         PBLinks.Image = My.Resources.A12_T32_Links
         PBRechts.Image = My.Resources.A12_T32_Rechts
     End Sub
-    Private Sub cbT34B_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbT34B_MouseHover(sender As Object, e As EventArgs) Handles cbT34B.MouseHover
         PBFront.Image = My.Resources.A13_T34_hvy_BF_Front
         PBHeck.Image = My.Resources.A13_T34_hvy_BF_Heck
         PBLinks.Image = My.Resources.A13_T34_hvy_BF_Links
         PBRechts.Image = My.Resources.A13_T34_hvy_BF_Rechts
     End Sub
-    Private Sub cbM6A2E1_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cbM6A2E1_MouseHover(sender As Object, e As EventArgs) Handles cbM6A2E1.MouseHover
         PBFront.Image = My.Resources.A45_M6A2E1_Front
         PBHeck.Image = My.Resources.A45_M6A2E1_Heck
         PBLinks.Image = My.Resources.A45_M6A2E1_Links
