@@ -37,11 +37,11 @@ Partial Public Class Skinpack_Selector_Main_Form
     Private Sub Skinpack_Selector_Main_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             MsgBox("Please select the path of your WoT installation.")
-            ' The dialog result is not checked, so a cancelled dialog leaves SelectedPath as it
-            ' was, which is empty on the first show.
-            fbdPath.ShowDialog()
-            Dim strTempPath As String = fbdPath.SelectedPath
-            txtPath.Text = strTempPath & "\res_mods\1.4.1.1\vehicles\"
+            ' A cancelled dialog leaves txtPath empty, and the installs wait for a path.
+            If fbdPath.ShowDialog() = DialogResult.OK Then
+                Dim strTempPath As String = fbdPath.SelectedPath
+                txtPath.Text = strTempPath & "\res_mods\1.4.1.1\vehicles\"
+            End If
         Catch ex As Exception
             MsgBox("Could not get the path.Please try it again")
         End Try
@@ -68,6 +68,10 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' nations are skipped and the bar stays at the last value set.
     ''' </summary>
     Private Sub cmdInstallAll_Click(sender As Object, e As EventArgs) Handles cmdInstallAll.Click
+        If txtPath.Text = "" Then
+            MsgBox("Please select the path of your WoT installation.")
+            Exit Sub
+        End If
         ' Passed ByRef to parameters typed Object. A Const can only go in as a copy, so the
         ' callees cannot change it.
         Const bAllTanks As Boolean = True
@@ -110,14 +114,15 @@ Partial Public Class Skinpack_Selector_Main_Form
     End Sub
 
     ''' <summary>
-    ''' Unlike the load prompt, stores the folder exactly as picked, without the res_mods suffix or
-    ''' a trailing backslash. Installs and Clean then work directly under that folder.
+    ''' Like the load prompt, takes the game folder and adds the res_mods suffix. A cancelled dialog
+    ''' leaves txtPath as it was.
     ''' </summary>
     Private Sub cmdPath_Click(sender As Object, e As EventArgs) Handles cmdPath.Click
 
-        fbdPath.ShowDialog()
+        If fbdPath.ShowDialog() = DialogResult.OK Then
 
-        txtPath.Text = fbdPath.SelectedPath
+            txtPath.Text = fbdPath.SelectedPath & "\res_mods\1.4.1.1\vehicles\"
+        End If
 
     End Sub
 
@@ -126,6 +131,10 @@ Partial Public Class Skinpack_Selector_Main_Form
     ''' Both handlers need the same change when a nation is added.
     ''' </summary>
     Private Sub cmdInstallSelected_Click(sender As Object, e As EventArgs) Handles cmdInstallSelected.Click
+        If txtPath.Text = "" Then
+            MsgBox("Please select the path of your WoT installation.")
+            Exit Sub
+        End If
         'Variablen deklarieren
         Const bAllTanks As Boolean = False
         PBInstallation.Value = 0
@@ -170,13 +179,12 @@ Partial Public Class Skinpack_Selector_Main_Form
         Try
 
 
-            ' Any exception, such as a missing folder, a locked file or an empty path, is
-            ' swallowed, so a failed clean gives no message. CreateDirectory is skipped if the
-            ' delete throws.
+            ' Any exception, such as a missing folder, a locked file or an empty path, is shown,
+            ' and CreateDirectory is skipped.
             My.Computer.FileSystem.DeleteDirectory(txtPath.Text, FileIO.DeleteDirectoryOption.DeleteAllContents)
             My.Computer.FileSystem.CreateDirectory(txtPath.Text)
         Catch ex As Exception
-
+            MsgBox("Could not clean the vehicle folder: " & ex.Message)
         End Try
     End Sub
 
@@ -337,9 +345,10 @@ Partial Public Class Skinpack_Selector_Main_Form
                 ZipFile.ExtractToDirectory(strTempPath & "G89_Leopard1.zip", strTempPath & "\G89_Leopard1\")
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G89_Leopard1.zip")
             Else
-                ' On this branch the zip written above stays in the nation folder. No exception is
-                ' raised, and the remaining tanks still run.
+                ' On this branch the zip written above is deleted unused. No exception is raised,
+                ' and the remaining tanks still run.
                 MsgBox("There is allready a folder with files for the Leopard 1, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G89_Leopard1.zip")
             End If
 
         End If
@@ -356,6 +365,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G96_VK3002M.zip")
             Else
                 MsgBox("There is allready a folder with files for the VK30.02M, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G96_VK3002M.zip")
             End If
         End If
 
@@ -372,6 +382,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G26_VK1602.zip")
             Else
                 MsgBox("There is allready a folder for the VK16.02, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G26_VK1602.zip")
             End If
         End If
         If cbVK2801.Checked = True Or bAll = True Then
@@ -387,6 +398,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G66_VK2801.zip")
             Else
                 MsgBox("There is allready a folder for the VK28.01, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G66_VK2801.zip")
             End If
         End If
 
@@ -403,6 +415,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G65_JagdTiger_SdKfz_185.zip")
             Else
                 MsgBox("There is allready a folder for the 8.8 Jagdtiger, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G65_JagdTiger_SdKfz_185.zip")
             End If
         End If
         If cbSkorpionG.Checked = True Or bAll = True Then
@@ -418,6 +431,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G114_Rheinmetall_Skorpian.zip")
             Else
                 MsgBox("There is allready a folder for the Rheinmetall Skorpion G, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G114_Rheinmetall_Skorpian.zip")
             End If
         End If
 
@@ -434,6 +448,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "G136_Tiger_131.zip")
             Else
                 MsgBox("There is allready a folder for the Tiger 131, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "G136_Tiger_131.zip")
             End If
         End If
     End Sub
@@ -460,6 +475,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(strTempPath & "GB83_FV4005.zip")
             Else
                 MsgBox("There is allready a folder with files for the FV4005 Stage II, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(strTempPath & "GB83_FV4005.zip")
             End If
 
         End If

@@ -44,6 +44,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "F16_AMX_13_75.zip")
             Else
                 MsgBox("There is allready a folder with files for the Amx 13 75, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "F16_AMX_13_75.zip")
             End If
         End If
 
@@ -58,6 +59,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "F97_ELC_EVEN_90.zip")
             Else
                 MsgBox("There is allready a folder with files for the ELC EVEN 90, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "F97_ELC_EVEN_90.zip")
             End If
         End If
 
@@ -75,6 +77,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "F11_Renault_G1R.zip")
             Else
                 MsgBox("There is allready a folder with files for the G1R, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "F11_Renault_G1R.zip")
             End If
         End If
 
@@ -101,6 +104,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "A101_m56.zip")
             Else
                 MsgBox("There is allready a folder with files for the M56 Scorpion, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "A101_m56.zip")
             End If
         End If
 
@@ -114,6 +118,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "A45_M6A2E1.zip")
             Else
                 MsgBox("There is allready a folder with files for the M6A2E1, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "A45_M6A2E1.zip")
             End If
         End If
 
@@ -127,6 +132,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "A12_T32.zip")
             Else
                 MsgBox("There is allready a folder with files for the T32, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "A12_T32.zip")
             End If
         End If
 
@@ -140,6 +146,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "A13_T34_hvy_BF.zip")
             Else
                 MsgBox("There is allready a folder with files for the T34B, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "A13_T34_hvy_BF.zip")
             End If
         End If
 
@@ -165,6 +172,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "S22_Strv_S1.zip")
             Else
                 MsgBox("There is allready a folder with files for the Strv S1, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "S22_Strv_S1.zip")
             End If
         End If
     End Sub
@@ -190,6 +198,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "It13_Progetto_M35_mod_46.zip")
             Else
                 MsgBox("There is allready a folder with files for the Progetto M35, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "It13_Progetto_M35_mod_46.zip")
             End If
         End If
     End Sub
@@ -217,6 +226,7 @@ Partial Public Class Skinpack_Selector_Main_Form
                 My.Computer.FileSystem.DeleteFile(path & "Ch19_121B.zip")
             Else
                 MsgBox("There is allready a folder with files for the 121, please delete it first.")
+                My.Computer.FileSystem.DeleteFile(path & "Ch19_121B.zip")
             End If
         End If
 

@@ -35,14 +35,14 @@ Public Class MainFormTests
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs the action while a timer accepts each dialog that it opens, noting the dialog's type.</summary>
-    Private Sub Answering(action As Action)
+    ''' <summary>Runs the action while a timer accepts (or cancels) each dialog that it opens, noting the dialog's type.</summary>
+    Private Sub Answering(action As Action, Optional cancel As Boolean = False)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
                                        If open.Modal AndAlso open.AcceptButton IsNot Nothing Then
                                            dialogs.Add(open.GetType().Name)
-                                           CType(open.AcceptButton, Button).PerformClick()
+                                           CType(If(cancel AndAlso open.CancelButton IsNot Nothing, open.CancelButton, open.AcceptButton), Button).PerformClick()
                                            Exit For
                                        End If
                                    Next
@@ -87,12 +87,25 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub ChangePathTakesThePickedFolderAsItIs()
+    Public Sub ChangePathPointsAtThePickedGameFoldersVehicles()
         Dim picked = Path.Combine(folder, "mods")
         Directory.CreateDirectory(picked)
         form.fbdPath.SelectedPath = picked
         Answering(Sub() Raise(form.cmdPath, "OnClick"))
-        Assert.Equal(picked, form.txtPath.Text)
+        Assert.Equal(picked & "\res_mods\1.4.1.1\vehicles\", form.txtPath.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ACancelledFolderChoiceLeavesNoPathAndTheInstallsWaitForOne()
+        form.txtPath.Text = ""
+        Answering(Sub()
+                      Raise(form, "OnLoad")
+                      Raise(form.cmdPath, "OnClick")
+                      Raise(form.cmdInstallAll, "OnClick")
+                  End Sub, cancel:=True)
+        Assert.Equal("", form.txtPath.Text)
+        Assert.Equal(4, dialogs.Count)
+        Assert.Equal("Initial loading completed.", form.lblStatus.Text)
     End Sub
 
     <Fact>
@@ -127,7 +140,7 @@ Public Class MainFormTests
         Answering(Sub() Raise(form.cmdInstallSelected, "OnClick"))
         Assert.Equal({"MessageBoxForm"}, dialogs)
         Assert.Equal({Path.Combine(existing, "own.txt")}, Directory.GetFiles(existing))
-        Assert.True(File.Exists(Path.Combine(folder, "german", "G89_Leopard1.zip")))
+        Assert.False(File.Exists(Path.Combine(folder, "german", "G89_Leopard1.zip")))
         Assert.True(File.Exists(Path.Combine(folder, "german", "G96_VK3002M", "G96_VK3002M.txt")))
     End Sub
 
