@@ -110,7 +110,7 @@ Partial Class Skinpack_Selector_Main_Form
         Me.Label54 = New System.Windows.Forms.Label()
         Me.Label55 = New System.Windows.Forms.Label()
         Me.Label56 = New System.Windows.Forms.Label()
-        Me.cpProgettoM35 = New System.Windows.Forms.CheckBox()
+        Me.cbProgettoM35 = New System.Windows.Forms.CheckBox()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
@@ -1308,7 +1308,7 @@ Partial Class Skinpack_Selector_Main_Form
         Me.TPItaly.Controls.Add(Me.Label54)
         Me.TPItaly.Controls.Add(Me.Label55)
         Me.TPItaly.Controls.Add(Me.Label56)
-        Me.TPItaly.Controls.Add(Me.cpProgettoM35)
+        Me.TPItaly.Controls.Add(Me.cbProgettoM35)
         Me.TPItaly.Controls.Add(Me.Label57)
         Me.TPItaly.Controls.Add(Me.Label58)
         Me.TPItaly.Controls.Add(Me.Label59)
@@ -1396,16 +1396,16 @@ Partial Class Skinpack_Selector_Main_Form
         Me.Label56.TabIndex = 14
         Me.Label56.Text = "Tier VII"
         '
-        'cpProgettoM35
+        'cbProgettoM35
         '
-        Me.cpProgettoM35.AutoSize = True
-        Me.cpProgettoM35.Dock = System.Windows.Forms.DockStyle.Top
-        Me.cpProgettoM35.Location = New System.Drawing.Point(3, 42)
-        Me.cpProgettoM35.Name = "cpProgettoM35"
-        Me.cpProgettoM35.Size = New System.Drawing.Size(246, 17)
-        Me.cpProgettoM35.TabIndex = 22
-        Me.cpProgettoM35.Text = "ProgettoM35 ""Spaghetto"""
-        Me.cpProgettoM35.UseVisualStyleBackColor = True
+        Me.cbProgettoM35.AutoSize = True
+        Me.cbProgettoM35.Dock = System.Windows.Forms.DockStyle.Top
+        Me.cbProgettoM35.Location = New System.Drawing.Point(3, 42)
+        Me.cbProgettoM35.Name = "cbProgettoM35"
+        Me.cbProgettoM35.Size = New System.Drawing.Size(246, 17)
+        Me.cbProgettoM35.TabIndex = 22
+        Me.cbProgettoM35.Text = "ProgettoM35 ""Spaghetto"""
+        Me.cbProgettoM35.UseVisualStyleBackColor = True
         '
         'Label57
         '

@@ -297,7 +297,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     End Sub
 
     '############################################################################################################Italy Skins------------------------------------------------------------------------------------------
-    Private Sub cpProgettoM35_MouseHover(sender As Object, e As EventArgs) Handles cpProgettoM35.MouseHover
+    Private Sub cbProgettoM35_MouseHover(sender As Object, e As EventArgs) Handles cbProgettoM35.MouseHover
         PBFront.Image = My.Resources.It13_Progetto_M35_mod_46_Front
         PBHeck.Image = My.Resources.It13_Progetto_M35_mod_46_Heck
         PBLinks.Image = My.Resources.It13_Progetto_M35_mod_46_Links
@@ -403,12 +403,12 @@ Partial Public Class Skinpack_Selector_Main_Form
         End If
 
         If cb88Tiger.Checked = True Or bAll = True Then
-            Dim fs887 As IO.FileStream
-            Dim b887() As Byte
-            fs887 = New IO.FileStream(strTempPath & "G65_JagdTiger_SdKfz_185.zip", IO.FileMode.Create)
-            b887 = My.Resources.G65_JagdTiger_SdKfz_185
-            fs887.Write(b887, 0, b887.Length)
-            fs887.Close()
+            Dim fs88Tiger As IO.FileStream
+            Dim b88Tiger() As Byte
+            fs88Tiger = New IO.FileStream(strTempPath & "G65_JagdTiger_SdKfz_185.zip", IO.FileMode.Create)
+            b88Tiger = My.Resources.G65_JagdTiger_SdKfz_185
+            fs88Tiger.Write(b88Tiger, 0, b88Tiger.Length)
+            fs88Tiger.Close()
             If Directory.Exists(strTempPath & "\G65_JagdTiger_SdKfz_185") = False Then
                 Directory.CreateDirectory(strTempPath & "\G65_JagdTiger_SdKfz_185")
                 ZipFile.ExtractToDirectory(strTempPath & "G65_JagdTiger_SdKfz_185.zip", strTempPath & "\G65_JagdTiger_SdKfz_185\")

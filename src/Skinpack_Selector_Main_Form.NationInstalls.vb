@@ -178,8 +178,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     End Sub
 
     ''' <summary>
-    ''' Installs the Progetto M35 pack under "\italy\" when it is ticked or bAll is True. The tick
-    ''' box is cpProgettoM35, not cb-prefixed.
+    ''' Installs the Progetto M35 pack under "\italy\" when it is ticked or bAll is True.
     ''' </summary>
     Public Sub InstallItalyTanks(ByRef bAll)
         Dim path As String = txtPath.Text
@@ -188,7 +187,7 @@ Partial Public Class Skinpack_Selector_Main_Form
         If Not Directory.Exists(path) Then
             Directory.CreateDirectory(path)
         End If
-        If cpProgettoM35.Checked Or bAll = True Then
+        If cbProgettoM35.Checked Or bAll = True Then
             Dim writerProgettoM35ZIP = New FileStream(path & "It13_Progetto_M35_mod_46.zip", FileMode.Create)
             writerProgettoM35ZIP.Write(My.Resources.It13_Progetto_M35_mod_46, 0, My.Resources.It13_Progetto_M35_mod_46.Length)
             writerProgettoM35ZIP.Close()

@@ -60,11 +60,7 @@ Partial Public Class Skinpack_Selector_Main_Form
     Friend WithEvents Label54 As System.Windows.Forms.Label
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Handles clauses and other references must use this name exactly as declared, including its
-    ''' prefix.
-    ''' </summary>
-    Friend WithEvents cpProgettoM35 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbProgettoM35 As System.Windows.Forms.CheckBox
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label

@@ -162,7 +162,7 @@ Public Class MainFormTests
             {form.cbFV4005, "GB83_FV4005"}, {form.cbAMX1375, "F16_AMX_13_75"}, {form.cbELCEven90, "F97_ELC_EVEN_90"},
             {form.cbG1R, "F11_Renault_G1R"}, {form.cbM56, "A101_m56"}, {form.cbT32, "A12_T32"},
             {form.cbT34B, "A13_T34_hvy_BF"}, {form.cbM6A2E1, "A45_M6A2E1"}, {form.cbSTRVS1, "S22_Strv_S1"},
-            {form.cpProgettoM35, "It13_Progetto_M35_mod_46"}, {form.cb121B, "Ch19_121"}}
+            {form.cbProgettoM35, "It13_Progetto_M35_mod_46"}, {form.cb121B, "Ch19_121"}}
         For Each preview In previews
             Raise(preview.Key, "OnMouseHover")
             ' The blank placeholder views differ in size only.
