@@ -30,7 +30,7 @@ Partial Class Skinpack_Selector_Main_Form
         Me.cmdInstallSelected = New System.Windows.Forms.Button()
         Me.lblPath = New System.Windows.Forms.Label()
         Me.gpbSelect = New System.Windows.Forms.GroupBox()
-        Me.TPPoland = New System.Windows.Forms.TabControl()
+        Me.TCNations = New System.Windows.Forms.TabControl()
         Me.TPGermany = New System.Windows.Forms.TabPage()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -126,7 +126,7 @@ Partial Class Skinpack_Selector_Main_Form
         Me.Label67 = New System.Windows.Forms.Label()
         Me.Label68 = New System.Windows.Forms.Label()
         Me.Label69 = New System.Windows.Forms.Label()
-        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.TPPoland = New System.Windows.Forms.TabPage()
         Me.Label70 = New System.Windows.Forms.Label()
         Me.Label71 = New System.Windows.Forms.Label()
         Me.Label72 = New System.Windows.Forms.Label()
@@ -161,7 +161,7 @@ Partial Class Skinpack_Selector_Main_Form
         CType(Me.pbClan, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gbSetup.SuspendLayout()
         Me.gpbSelect.SuspendLayout()
-        Me.TPPoland.SuspendLayout()
+        Me.TCNations.SuspendLayout()
         Me.TPGermany.SuspendLayout()
         Me.TPUSA.SuspendLayout()
         Me.TPChina.SuspendLayout()
@@ -169,7 +169,7 @@ Partial Class Skinpack_Selector_Main_Form
         Me.TPUK.SuspendLayout()
         Me.TPItaly.SuspendLayout()
         Me.TPSweden.SuspendLayout()
-        Me.TabPage1.SuspendLayout()
+        Me.TPPoland.SuspendLayout()
         Me.TPUSSR.SuspendLayout()
         Me.GBPreview.SuspendLayout()
         Me.GBPreviewLeftRight.SuspendLayout()
@@ -426,7 +426,7 @@ Partial Class Skinpack_Selector_Main_Form
         '
         'gpbSelect
         '
-        Me.gpbSelect.Controls.Add(Me.TPPoland)
+        Me.gpbSelect.Controls.Add(Me.TCNations)
         Me.gpbSelect.Dock = System.Windows.Forms.DockStyle.Top
         Me.gpbSelect.Location = New System.Drawing.Point(3, 16)
         Me.gpbSelect.Name = "gpbSelect"
@@ -435,26 +435,26 @@ Partial Class Skinpack_Selector_Main_Form
         Me.gpbSelect.TabStop = False
         Me.gpbSelect.Text = "Nation"
         '
-        'TPPoland
+        'TCNations
         '
-        Me.TPPoland.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
-        Me.TPPoland.Controls.Add(Me.TPGermany)
-        Me.TPPoland.Controls.Add(Me.TPUSA)
-        Me.TPPoland.Controls.Add(Me.TPChina)
-        Me.TPPoland.Controls.Add(Me.TPFrance)
-        Me.TPPoland.Controls.Add(Me.TPUK)
-        Me.TPPoland.Controls.Add(Me.TPItaly)
-        Me.TPPoland.Controls.Add(Me.TPSweden)
-        Me.TPPoland.Controls.Add(Me.TabPage1)
-        Me.TPPoland.Controls.Add(Me.TPUSSR)
-        Me.TPPoland.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.TPPoland.HotTrack = True
-        Me.TPPoland.Location = New System.Drawing.Point(3, 16)
-        Me.TPPoland.Name = "TPPoland"
-        Me.TPPoland.SelectedIndex = 0
-        Me.TPPoland.Size = New System.Drawing.Size(260, 280)
-        Me.TPPoland.SizeMode = System.Windows.Forms.TabSizeMode.FillToRight
-        Me.TPPoland.TabIndex = 0
+        Me.TCNations.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
+        Me.TCNations.Controls.Add(Me.TPGermany)
+        Me.TCNations.Controls.Add(Me.TPUSA)
+        Me.TCNations.Controls.Add(Me.TPChina)
+        Me.TCNations.Controls.Add(Me.TPFrance)
+        Me.TCNations.Controls.Add(Me.TPUK)
+        Me.TCNations.Controls.Add(Me.TPItaly)
+        Me.TCNations.Controls.Add(Me.TPSweden)
+        Me.TCNations.Controls.Add(Me.TPPoland)
+        Me.TCNations.Controls.Add(Me.TPUSSR)
+        Me.TCNations.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TCNations.HotTrack = True
+        Me.TCNations.Location = New System.Drawing.Point(3, 16)
+        Me.TCNations.Name = "TCNations"
+        Me.TCNations.SelectedIndex = 0
+        Me.TCNations.Size = New System.Drawing.Size(260, 280)
+        Me.TCNations.SizeMode = System.Windows.Forms.TabSizeMode.FillToRight
+        Me.TCNations.TabIndex = 0
         '
         'TPGermany
         '
@@ -1582,24 +1582,24 @@ Partial Class Skinpack_Selector_Main_Form
         Me.Label69.TabIndex = 11
         Me.Label69.Text = "Tier X"
         '
-        'TabPage1
+        'TPPoland
         '
-        Me.TabPage1.Controls.Add(Me.Label70)
-        Me.TabPage1.Controls.Add(Me.Label71)
-        Me.TabPage1.Controls.Add(Me.Label72)
-        Me.TabPage1.Controls.Add(Me.Label73)
-        Me.TabPage1.Controls.Add(Me.Label74)
-        Me.TabPage1.Controls.Add(Me.Label75)
-        Me.TabPage1.Controls.Add(Me.Label76)
-        Me.TabPage1.Controls.Add(Me.Label77)
-        Me.TabPage1.Controls.Add(Me.Label78)
-        Me.TabPage1.Controls.Add(Me.Label79)
-        Me.TabPage1.Location = New System.Drawing.Point(4, 25)
-        Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(252, 251)
-        Me.TabPage1.TabIndex = 11
-        Me.TabPage1.Text = "Poland"
-        Me.TabPage1.UseVisualStyleBackColor = True
+        Me.TPPoland.Controls.Add(Me.Label70)
+        Me.TPPoland.Controls.Add(Me.Label71)
+        Me.TPPoland.Controls.Add(Me.Label72)
+        Me.TPPoland.Controls.Add(Me.Label73)
+        Me.TPPoland.Controls.Add(Me.Label74)
+        Me.TPPoland.Controls.Add(Me.Label75)
+        Me.TPPoland.Controls.Add(Me.Label76)
+        Me.TPPoland.Controls.Add(Me.Label77)
+        Me.TPPoland.Controls.Add(Me.Label78)
+        Me.TPPoland.Controls.Add(Me.Label79)
+        Me.TPPoland.Location = New System.Drawing.Point(4, 25)
+        Me.TPPoland.Name = "TPPoland"
+        Me.TPPoland.Size = New System.Drawing.Size(252, 251)
+        Me.TPPoland.TabIndex = 11
+        Me.TPPoland.Text = "Poland"
+        Me.TPPoland.UseVisualStyleBackColor = True
         '
         'Label70
         '
@@ -1948,7 +1948,7 @@ Partial Class Skinpack_Selector_Main_Form
         Me.gbSetup.ResumeLayout(False)
         Me.gbSetup.PerformLayout()
         Me.gpbSelect.ResumeLayout(False)
-        Me.TPPoland.ResumeLayout(False)
+        Me.TCNations.ResumeLayout(False)
         Me.TPGermany.ResumeLayout(False)
         Me.TPGermany.PerformLayout()
         Me.TPUSA.ResumeLayout(False)
@@ -1963,8 +1963,8 @@ Partial Class Skinpack_Selector_Main_Form
         Me.TPItaly.PerformLayout()
         Me.TPSweden.ResumeLayout(False)
         Me.TPSweden.PerformLayout()
-        Me.TabPage1.ResumeLayout(False)
-        Me.TabPage1.PerformLayout()
+        Me.TPPoland.ResumeLayout(False)
+        Me.TPPoland.PerformLayout()
         Me.TPUSSR.ResumeLayout(False)
         Me.TPUSSR.PerformLayout()
         Me.GBPreview.ResumeLayout(False)
@@ -1996,7 +1996,7 @@ Partial Class Skinpack_Selector_Main_Form
     Friend WithEvents cmdInstallSelected As System.Windows.Forms.Button
     Friend WithEvents lblPath As System.Windows.Forms.Label
     Friend WithEvents gpbSelect As System.Windows.Forms.GroupBox
-    Friend WithEvents TPPoland As System.Windows.Forms.TabControl
+    Friend WithEvents TCNations As System.Windows.Forms.TabControl
     Friend WithEvents TPGermany As System.Windows.Forms.TabPage
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label

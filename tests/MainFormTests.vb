@@ -69,8 +69,8 @@ Public Class MainFormTests
             Assert.NotNull(main.PBFront.Image)
             Assert.NotNull(main.PBRechts.Image)
             Assert.NotNull(main.pbClan.Image)
-            Assert.Equal({"TPGermany", "TPUSA", "TPChina", "TPFrance", "TPUK", "TPItaly", "TPSweden", "TabPage1", "TPUSSR"},
-                         main.TPPoland.TabPages.Cast(Of TabPage)().Select(Function(page) page.Name))
+            Assert.Equal({"TPGermany", "TPUSA", "TPChina", "TPFrance", "TPUK", "TPItaly", "TPSweden", "TPPoland", "TPUSSR"},
+                         main.TCNations.TabPages.Cast(Of TabPage)().Select(Function(page) page.Name))
         Finally
             main.Close()
         End Try
