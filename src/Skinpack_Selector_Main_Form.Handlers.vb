@@ -39,8 +39,7 @@ Partial Public Class Skinpack_Selector_Main_Form
             MsgBox("Please select the path of your WoT installation.")
             ' A cancelled dialog leaves txtPath empty, and the installs wait for a path.
             If fbdPath.ShowDialog() = DialogResult.OK Then
-                Dim strTempPath As String = fbdPath.SelectedPath
-                txtPath.Text = strTempPath & "\res_mods\1.4.1.1\vehicles\"
+                txtPath.Text = fbdPath.SelectedPath & "\res_mods\1.4.1.1\vehicles\"
             End If
         Catch ex As Exception
             MsgBox("Could not get the path.Please try it again")
